@@ -1,5 +1,6 @@
 Public Module CIniClass
     Private Declare Ansi Function GetPrivateProfileStringKey Lib "kernel32" Alias "GetPrivateProfileStringA" (
+    <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)>
     ByVal lpApplicationName As String,
     ByVal lpKeyName As String,
     ByVal lpDefault As String,
@@ -16,6 +17,7 @@ Public Module CIniClass
     ) As Integer
 
     Private Declare Ansi Function GetPrivateProfileInt Lib "kernel32.dll" Alias "GetPrivateProfileIntA" (
+    <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)>
     ByVal lpApplicationName As String,
     ByVal lpKeyName As String,
     ByVal nDefault As Integer,

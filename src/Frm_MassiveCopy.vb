@@ -38,7 +38,7 @@ Public Class Frm_MassiveCopy
         ' The loop does not stop at the first match, so if two enabled slots share the source
         ' name, the higher slot is the one copied from.
         For Cmd = 0 To LecturaCMD.MaxCommands
-            If XTRCommandsList(Cmd).CommandIndex <> -1 AndAlso XTRCommandsList(Cmd).Section = CmdFrom And XTRCommandsList(Cmd).Enable = True Then
+            If XTRCommandsList(Cmd).CommandIndex <> -1 AndAlso XTRCommandsList(Cmd).Section <> Nothing AndAlso XTRCommandsList(Cmd).Section = CmdFrom And XTRCommandsList(Cmd).Enable = True Then
                 CmdFromIndex = Cmd
             End If
         Next
