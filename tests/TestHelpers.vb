@@ -1,6 +1,6 @@
 ''' <summary>
-''' The program keeps its state in LecturaCMD and in the main form's default instance, so every test
-''' starts from a file opened the way ReadCommand's click handler opens it.
+''' The program keeps its state in LecturaCMD and in the main form's default instance, so the tests of
+''' the file jobs start from a file opened the way ReadCommand's click handler opens it.
 ''' </summary>
 Module TestHelpers
     Public Const SampleFile As String = "// before any section" & vbLf &
