@@ -181,7 +181,7 @@ Partial Public Class Frm_CmdManager
                 Dim DateX As String = " " & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "_" & Now.Minute & "_" & Now.Second & ".txt" 'Obtiene la Fecha Actual
                 'Generar BackUP
                 Dim Original As String = FilePath
-                Dim Dest As String = Original.Replace(".txt", DateX)
+                Dim Dest As String = IO.Path.ChangeExtension(Original, Nothing) & DateX
                 ' With AllDialogs, Windows shows its own copy and overwrite dialogs. If the user
                 ' cancels one, DoNothing skips the backup without raising an error, and the save
                 ' below still goes ahead.

@@ -33,6 +33,18 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub TheBackupOfAnUpperCaseTxtFileIsANewDatedFile()
+        Dim path = OpenCommandFile(SampleFile, "COMMAND.TXT")
+        Using AnswerBoxes("Yes", "OK")
+            MainForm().SaveCommand.PerformClick()
+        End Using
+
+        Dim backup = IO.Directory.GetFiles(IO.Path.GetDirectoryName(path), "COMMAND *.txt").Single()
+        Assert.Equal(SampleFile, IO.File.ReadAllText(backup))
+        Assert.Equal("Syntax = ""/move""", SectionLines(path, "MOVE")(0))
+    End Sub
+
+    <Fact>
     Public Sub ResetWritesEveryNamedCommandWithItsFactoryDefaults()
         Dim path = OpenCommandFile(SampleFile)
         Using AnswerBoxes("Yes")

@@ -39,14 +39,14 @@ Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Writes text to a new Command.txt and runs what ReadCommand's click handler runs once its file
+    ''' Writes text to a new file (Command.txt unless named) and runs what ReadCommand's click handler runs once its file
     ''' dialog has given that path.
     ''' </summary>
-    Public Function OpenCommandFile(text As String) As String
+    Public Function OpenCommandFile(text As String, Optional name As String = "Command.txt") As String
         Dim form = MainForm()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(path)
-        path = IO.Path.Combine(path, "Command.txt")
+        path = IO.Path.Combine(path, name)
         IO.File.WriteAllText(path, text)
         LecturaCMD.SelectedCommandIndex = -1
         form.FilePath = path
