@@ -60,13 +60,14 @@ Partial Public Class Frm_CmdManager
     End Sub
 
     ''' <summary>
-    ''' The settings are read before the panel switch. Only the command ids 12, 52, 109, 64 and 17
-    ''' have a panel. Any other id leaves the panels exactly as the last matching command left them.
+    ''' The settings are read before the panel switch. Only the helper, gift, party, rename and reset
+    ''' commands have a panel. Any other id leaves the panels exactly as the last matching command
+    ''' left them.
     ''' </summary>
     Private Sub CommandList_SelectedValueChanged(sender As Object, e As EventArgs) Handles CommandList.SelectedValueChanged
         LecturaCMD.ReadCommandSetting(CommandList.SelectedItem)
         Select Case LecturaCMD.GetCommandId(CommandList.SelectedItem)
-            Case 12
+            Case eCmdNumber.CMD_HELPER
                 Panel1.Visible = True
                 Panel2.Visible = False
                 Panel3.Visible = False
@@ -75,28 +76,28 @@ Partial Public Class Frm_CmdManager
                 ' The shown panel is moved to the top-left corner wherever it sits in the
                 ' designer.
                 Panel1.Location = New Point(5, 5)
-            Case 52
+            Case eCmdNumber.CMD_GIFT
                 Panel1.Visible = False
                 Panel2.Visible = True
                 Panel3.Visible = False
                 Panel4.Visible = False
                 Panel5.Visible = False
                 Panel2.Location = New Point(5, 5)
-            Case 109
+            Case eCmdNumber.CMD_SET_PARTY
                 Panel1.Visible = False
                 Panel2.Visible = False
                 Panel3.Visible = True
                 Panel4.Visible = False
                 Panel5.Visible = False
                 Panel3.Location = New Point(5, 5)
-            Case 64
+            Case eCmdNumber.CMD_RENAME
                 Panel1.Visible = False
                 Panel2.Visible = False
                 Panel3.Visible = False
                 Panel4.Visible = True
                 Panel5.Visible = False
                 Panel4.Location = New Point(5, 5)
-            Case 17
+            Case eCmdNumber.CMD_RESET
                 Panel1.Visible = False
                 Panel2.Visible = False
                 Panel3.Visible = False
