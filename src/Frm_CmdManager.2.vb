@@ -135,7 +135,7 @@ Partial Public Class Frm_CmdManager
         Class6.CheckState = CheckState.Checked
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ReadCommand.Click
+    Private Sub ReadCommand_Click(sender As Object, e As EventArgs) Handles ReadCommand.Click
         Dim openFileDlg As New OpenFileDialog
         openFileDlg.Multiselect = False
         openFileDlg.Filter = "Archivo de Texto (.TXT)|*.txt"
@@ -160,7 +160,7 @@ Partial Public Class Frm_CmdManager
 
     End Sub
 
-    Private Sub SaveCommand_Button(sender As Object, e As EventArgs) Handles SaveCommand.Click
+    Private Sub SaveCommand_Click(sender As Object, e As EventArgs) Handles SaveCommand.Click
         Dim SaveFile As Boolean = False
 
         If FilePath = "" Then Exit Sub
@@ -209,7 +209,7 @@ Partial Public Class Frm_CmdManager
     ''' <summary>
     ''' The file is overwritten with defaults at once, and no backup is offered on this path.
     ''' </summary>
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles CreateNewCommand.Click
+    Private Sub CreateNewCommand_Click(sender As Object, e As EventArgs) Handles CreateNewCommand.Click
         If MessageBox.Show("Atención! Esto reseteara el archivo por completo a la configuración de fabrica y se borraran todos los cambios", "OblaNo", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
             LecturaCMD.ForceFillCommand()
             LecturaCMD.SaveFile()
@@ -243,7 +243,7 @@ Partial Public Class Frm_CmdManager
         End If
     End Sub
 
-    Private Sub AbrirConEditorDeTextoToolStripMenuoItem_Click(sender As Object, e As EventArgs) Handles AbrirConEditorDeTextoToolStripMenuItem.Click
+    Private Sub AbrirConEditorDeTextoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AbrirConEditorDeTextoToolStripMenuItem.Click
         If FilePath = "" Then Exit Sub
         Try
             ' Passing a .txt path opens it with the program Windows associates with that

@@ -8,7 +8,7 @@ Public Class Frm_MassiveCopy
     ''' Both lists get the same names in the same order, so a name picked in either list identifies
     ''' the same command slots.
     ''' </summary>
-    Private Sub Frm_CopySettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_MassiveCopy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         For Cmd = 0 To LecturaCMD.MaxCommands
             ' Only slots with a CommandIndex other than -1, a Section and Enable set are offered,
             ' and the click handler applies the same test, so only listed commands can be read or
