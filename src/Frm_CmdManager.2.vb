@@ -1,4 +1,3 @@
-Imports System.Runtime.InteropServices
 Partial Public Class Frm_CmdManager
     Inherits System.Windows.Forms.Form
 
@@ -168,15 +167,6 @@ Partial Public Class Frm_CmdManager
         If Readed = True Then
 
             If MessageBox.Show("Deseas crear una copia antes de guardar los cambios?", "OblaNo", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
-                Dim fecha As DateTime
-                Dim DateOnly As DateTime
-
-                fecha = Now
-                DateOnly = Date.Parse(fecha.Date)
-                Dim hora As String = DateOnly.ToString("tt").Replace(". ", "")
-
-
-
                 ' The backup name is " day-month-year-hour_minute_second.txt", with no zero
                 ' padding. Two backups taken within the same second get the same name.
                 Dim DateX As String = " " & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "_" & Now.Minute & "_" & Now.Second & ".txt" 'Obtiene la Fecha Actual
