@@ -465,140 +465,140 @@ Module LecturaCMD
             ' Length > 1 keeps the InitCommands defaults when the value is empty or holds one
             ' item. Once there is more than one item, all four must be present and numeric.
             ' Indices 0 to 3 are read directly, and each string is converted to Integer.
-            Dim Value() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Enable"), ",")
-            If Value.Length > 1 Then
-                XTRCommandsList(i).Settings.Enable.Free = Value(0)
-                XTRCommandsList(i).Settings.Enable.VIP1 = Value(1)
-                XTRCommandsList(i).Settings.Enable.VIP2 = Value(2)
-                XTRCommandsList(i).Settings.Enable.VIP3 = Value(3)
+            Dim EnableValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Enable"), ",")
+            If EnableValues.Length > 1 Then
+                XTRCommandsList(i).Settings.Enable.Free = EnableValues(0)
+                XTRCommandsList(i).Settings.Enable.VIP1 = EnableValues(1)
+                XTRCommandsList(i).Settings.Enable.VIP2 = EnableValues(2)
+                XTRCommandsList(i).Settings.Enable.VIP3 = EnableValues(3)
             End If
-            Dim Value2() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Money"), ",")
-            If Value2.Length > 1 Then
-                XTRCommandsList(i).Settings.Money.Free = Value2(0)
-                XTRCommandsList(i).Settings.Money.VIP1 = Value2(1)
-                XTRCommandsList(i).Settings.Money.VIP2 = Value2(2)
-                XTRCommandsList(i).Settings.Money.VIP3 = Value2(3)
+            Dim MoneyValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Money"), ",")
+            If MoneyValues.Length > 1 Then
+                XTRCommandsList(i).Settings.Money.Free = MoneyValues(0)
+                XTRCommandsList(i).Settings.Money.VIP1 = MoneyValues(1)
+                XTRCommandsList(i).Settings.Money.VIP2 = MoneyValues(2)
+                XTRCommandsList(i).Settings.Money.VIP3 = MoneyValues(3)
             End If
-            Dim Value3() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MinLevel"), ",")
-            If Value3.Length > 1 Then
-                XTRCommandsList(i).Settings.MinLevel.Free = Value3(0)
-                XTRCommandsList(i).Settings.MinLevel.VIP1 = Value3(1)
-                XTRCommandsList(i).Settings.MinLevel.VIP2 = Value3(2)
-                XTRCommandsList(i).Settings.MinLevel.VIP3 = Value3(3)
+            Dim MinLevelValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MinLevel"), ",")
+            If MinLevelValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MinLevel.Free = MinLevelValues(0)
+                XTRCommandsList(i).Settings.MinLevel.VIP1 = MinLevelValues(1)
+                XTRCommandsList(i).Settings.MinLevel.VIP2 = MinLevelValues(2)
+                XTRCommandsList(i).Settings.MinLevel.VIP3 = MinLevelValues(3)
             End If
-            Dim Value4() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MaxLevel"), ",")
-            If Value4.Length > 1 Then
-                XTRCommandsList(i).Settings.MaxLevel.Free = Value4(0)
-                XTRCommandsList(i).Settings.MaxLevel.VIP1 = Value4(1)
-                XTRCommandsList(i).Settings.MaxLevel.VIP2 = Value4(2)
-                XTRCommandsList(i).Settings.MaxLevel.VIP3 = Value4(3)
+            Dim MaxLevelValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MaxLevel"), ",")
+            If MaxLevelValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MaxLevel.Free = MaxLevelValues(0)
+                XTRCommandsList(i).Settings.MaxLevel.VIP1 = MaxLevelValues(1)
+                XTRCommandsList(i).Settings.MaxLevel.VIP2 = MaxLevelValues(2)
+                XTRCommandsList(i).Settings.MaxLevel.VIP3 = MaxLevelValues(3)
             End If
-            Dim Value5() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MinReset"), ",")
-            If Value5.Length > 1 Then
-                XTRCommandsList(i).Settings.MinReset.Free = Value5(0)
-                XTRCommandsList(i).Settings.MinReset.VIP1 = Value5(1)
-                XTRCommandsList(i).Settings.MinReset.VIP2 = Value5(2)
-                XTRCommandsList(i).Settings.MinReset.VIP3 = Value5(3)
+            Dim MinResetValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MinReset"), ",")
+            If MinResetValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MinReset.Free = MinResetValues(0)
+                XTRCommandsList(i).Settings.MinReset.VIP1 = MinResetValues(1)
+                XTRCommandsList(i).Settings.MinReset.VIP2 = MinResetValues(2)
+                XTRCommandsList(i).Settings.MinReset.VIP3 = MinResetValues(3)
             End If
-            Dim Value6() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MaxReset"), ",")
-            If Value6.Length > 1 Then
-                XTRCommandsList(i).Settings.MaxReset.Free = Value6(0)
-                XTRCommandsList(i).Settings.MaxReset.VIP1 = Value6(1)
-                XTRCommandsList(i).Settings.MaxReset.VIP2 = Value6(2)
-                XTRCommandsList(i).Settings.MaxReset.VIP3 = Value6(3)
+            Dim MaxResetValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MaxReset"), ",")
+            If MaxResetValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MaxReset.Free = MaxResetValues(0)
+                XTRCommandsList(i).Settings.MaxReset.VIP1 = MaxResetValues(1)
+                XTRCommandsList(i).Settings.MaxReset.VIP2 = MaxResetValues(2)
+                XTRCommandsList(i).Settings.MaxReset.VIP3 = MaxResetValues(3)
             End If
-            Dim Value7() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MinMasterReset"), ",")
-            If Value7.Length > 1 Then
-                XTRCommandsList(i).Settings.MinMasterReset.Free = Value7(0)
-                XTRCommandsList(i).Settings.MinMasterReset.VIP1 = Value7(1)
-                XTRCommandsList(i).Settings.MinMasterReset.VIP2 = Value7(2)
-                XTRCommandsList(i).Settings.MinMasterReset.VIP3 = Value7(3)
+            Dim MinMasterResetValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MinMasterReset"), ",")
+            If MinMasterResetValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MinMasterReset.Free = MinMasterResetValues(0)
+                XTRCommandsList(i).Settings.MinMasterReset.VIP1 = MinMasterResetValues(1)
+                XTRCommandsList(i).Settings.MinMasterReset.VIP2 = MinMasterResetValues(2)
+                XTRCommandsList(i).Settings.MinMasterReset.VIP3 = MinMasterResetValues(3)
             End If
-            Dim Value8() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MaxMasterReset"), ",")
-            If Value8.Length > 1 Then
-                XTRCommandsList(i).Settings.MaxMasterReset.Free = Value8(0)
-                XTRCommandsList(i).Settings.MaxMasterReset.VIP1 = Value8(1)
-                XTRCommandsList(i).Settings.MaxMasterReset.VIP2 = Value8(2)
-                XTRCommandsList(i).Settings.MaxMasterReset.VIP3 = Value8(3)
+            Dim MaxMasterResetValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "MaxMasterReset"), ",")
+            If MaxMasterResetValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MaxMasterReset.Free = MaxMasterResetValues(0)
+                XTRCommandsList(i).Settings.MaxMasterReset.VIP1 = MaxMasterResetValues(1)
+                XTRCommandsList(i).Settings.MaxMasterReset.VIP2 = MaxMasterResetValues(2)
+                XTRCommandsList(i).Settings.MaxMasterReset.VIP3 = MaxMasterResetValues(3)
             End If
-            Dim Value9() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "AllowClass"), ",")
-            If Value9.Length > 1 Then
+            Dim AllowClassValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "AllowClass"), ",")
+            If AllowClassValues.Length > 1 Then
                 ' The file lists classes as DW, DK, FE, MG, DL, SU, RF, which is not the DBClass
                 ' declaration order. SaveFile and the form's Class0 to Class6 boxes use this same
                 ' order, so all three must change together.
-                XTRCommandsList(i).Settings.AllowClass.DW = Value9(0)
-                XTRCommandsList(i).Settings.AllowClass.DK = Value9(1)
-                XTRCommandsList(i).Settings.AllowClass.FE = Value9(2)
-                XTRCommandsList(i).Settings.AllowClass.MG = Value9(3)
-                XTRCommandsList(i).Settings.AllowClass.DL = Value9(4)
-                XTRCommandsList(i).Settings.AllowClass.SU = Value9(5)
-                XTRCommandsList(i).Settings.AllowClass.RF = Value9(6)
+                XTRCommandsList(i).Settings.AllowClass.DW = AllowClassValues(0)
+                XTRCommandsList(i).Settings.AllowClass.DK = AllowClassValues(1)
+                XTRCommandsList(i).Settings.AllowClass.FE = AllowClassValues(2)
+                XTRCommandsList(i).Settings.AllowClass.MG = AllowClassValues(3)
+                XTRCommandsList(i).Settings.AllowClass.DL = AllowClassValues(4)
+                XTRCommandsList(i).Settings.AllowClass.SU = AllowClassValues(5)
+                XTRCommandsList(i).Settings.AllowClass.RF = AllowClassValues(6)
             End If
-            Dim Value10() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "AllowPK"), ",")
-            If Value10.Length > 1 Then
-                XTRCommandsList(i).Settings.AllowPK.Free = Value10(0)
-                XTRCommandsList(i).Settings.AllowPK.VIP1 = Value10(1)
-                XTRCommandsList(i).Settings.AllowPK.VIP2 = Value10(2)
-                XTRCommandsList(i).Settings.AllowPK.VIP3 = Value10(3)
+            Dim AllowPKValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "AllowPK"), ",")
+            If AllowPKValues.Length > 1 Then
+                XTRCommandsList(i).Settings.AllowPK.Free = AllowPKValues(0)
+                XTRCommandsList(i).Settings.AllowPK.VIP1 = AllowPKValues(1)
+                XTRCommandsList(i).Settings.AllowPK.VIP2 = AllowPKValues(2)
+                XTRCommandsList(i).Settings.AllowPK.VIP3 = AllowPKValues(3)
             End If
             ' The file key is Delay, stored in MsgDelay. SaveFile writes the same key name.
-            Dim Value11() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Delay"), ",")
-            If Value11.Length > 1 Then
-                XTRCommandsList(i).Settings.MsgDelay.Free = Value11(0)
-                XTRCommandsList(i).Settings.MsgDelay.VIP1 = Value11(1)
-                XTRCommandsList(i).Settings.MsgDelay.VIP2 = Value11(2)
-                XTRCommandsList(i).Settings.MsgDelay.VIP3 = Value11(3)
+            Dim DelayValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Delay"), ",")
+            If DelayValues.Length > 1 Then
+                XTRCommandsList(i).Settings.MsgDelay.Free = DelayValues(0)
+                XTRCommandsList(i).Settings.MsgDelay.VIP1 = DelayValues(1)
+                XTRCommandsList(i).Settings.MsgDelay.VIP2 = DelayValues(2)
+                XTRCommandsList(i).Settings.MsgDelay.VIP3 = DelayValues(3)
             End If
-            Dim Value12() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "WC"), ",")
-            If Value12.Length > 1 Then
-                XTRCommandsList(i).Settings.WC.Free = Value12(0)
-                XTRCommandsList(i).Settings.WC.VIP1 = Value12(1)
-                XTRCommandsList(i).Settings.WC.VIP2 = Value12(2)
-                XTRCommandsList(i).Settings.WC.VIP3 = Value12(3)
+            Dim WCValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "WC"), ",")
+            If WCValues.Length > 1 Then
+                XTRCommandsList(i).Settings.WC.Free = WCValues(0)
+                XTRCommandsList(i).Settings.WC.VIP1 = WCValues(1)
+                XTRCommandsList(i).Settings.WC.VIP2 = WCValues(2)
+                XTRCommandsList(i).Settings.WC.VIP3 = WCValues(3)
             End If
-            Dim Value13() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "WP"), ",")
-            If Value13.Length > 1 Then
-                XTRCommandsList(i).Settings.WP.Free = Value13(0)
-                XTRCommandsList(i).Settings.WP.VIP1 = Value13(1)
-                XTRCommandsList(i).Settings.WP.VIP2 = Value13(2)
-                XTRCommandsList(i).Settings.WP.VIP3 = Value13(3)
+            Dim WPValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "WP"), ",")
+            If WPValues.Length > 1 Then
+                XTRCommandsList(i).Settings.WP.Free = WPValues(0)
+                XTRCommandsList(i).Settings.WP.VIP1 = WPValues(1)
+                XTRCommandsList(i).Settings.WP.VIP2 = WPValues(2)
+                XTRCommandsList(i).Settings.WP.VIP3 = WPValues(3)
             End If
-            Dim Value14() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "GP"), ",")
-            If Value14.Length > 1 Then
-                XTRCommandsList(i).Settings.GP.Free = Value14(0)
-                XTRCommandsList(i).Settings.GP.VIP1 = Value14(1)
-                XTRCommandsList(i).Settings.GP.VIP2 = Value14(2)
-                XTRCommandsList(i).Settings.GP.VIP3 = Value14(3)
+            Dim GPValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "GP"), ",")
+            If GPValues.Length > 1 Then
+                XTRCommandsList(i).Settings.GP.Free = GPValues(0)
+                XTRCommandsList(i).Settings.GP.VIP1 = GPValues(1)
+                XTRCommandsList(i).Settings.GP.VIP2 = GPValues(2)
+                XTRCommandsList(i).Settings.GP.VIP3 = GPValues(3)
             End If
-            Dim Value15() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Ruud"), ",")
-            If Value15.Length > 1 Then
-                XTRCommandsList(i).Settings.Ruud.Free = Value15(0)
-                XTRCommandsList(i).Settings.Ruud.VIP1 = Value15(1)
-                XTRCommandsList(i).Settings.Ruud.VIP2 = Value15(2)
-                XTRCommandsList(i).Settings.Ruud.VIP3 = Value15(3)
+            Dim RuudValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Ruud"), ",")
+            If RuudValues.Length > 1 Then
+                XTRCommandsList(i).Settings.Ruud.Free = RuudValues(0)
+                XTRCommandsList(i).Settings.Ruud.VIP1 = RuudValues(1)
+                XTRCommandsList(i).Settings.Ruud.VIP2 = RuudValues(2)
+                XTRCommandsList(i).Settings.Ruud.VIP3 = RuudValues(3)
             End If
-            Dim Value16() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "ValueLimit"), ",")
-            If Value16.Length > 1 Then
-                XTRCommandsList(i).Settings.ValueLimit.Free = Value16(0)
-                XTRCommandsList(i).Settings.ValueLimit.VIP1 = Value16(1)
-                XTRCommandsList(i).Settings.ValueLimit.VIP2 = Value16(2)
-                XTRCommandsList(i).Settings.ValueLimit.VIP3 = Value16(3)
+            Dim ValueLimitValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "ValueLimit"), ",")
+            If ValueLimitValues.Length > 1 Then
+                XTRCommandsList(i).Settings.ValueLimit.Free = ValueLimitValues(0)
+                XTRCommandsList(i).Settings.ValueLimit.VIP1 = ValueLimitValues(1)
+                XTRCommandsList(i).Settings.ValueLimit.VIP2 = ValueLimitValues(2)
+                XTRCommandsList(i).Settings.ValueLimit.VIP3 = ValueLimitValues(3)
             End If
             ' The colour parts go into Byte fields, so each must be a whole number from 0 to 255.
             ' The file order is red, green, blue, alpha.
-            Dim Value17() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "BG_RGBA"), ",")
-            If Value17.Length > 1 Then
-                XTRCommandsList(i).Settings.BG_RGBAColor.Red = Value17(0)
-                XTRCommandsList(i).Settings.BG_RGBAColor.Green = Value17(1)
-                XTRCommandsList(i).Settings.BG_RGBAColor.Blue = Value17(2)
-                XTRCommandsList(i).Settings.BG_RGBAColor.Alpha = Value17(3)
+            Dim BG_RGBAValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "BG_RGBA"), ",")
+            If BG_RGBAValues.Length > 1 Then
+                XTRCommandsList(i).Settings.BG_RGBAColor.Red = BG_RGBAValues(0)
+                XTRCommandsList(i).Settings.BG_RGBAColor.Green = BG_RGBAValues(1)
+                XTRCommandsList(i).Settings.BG_RGBAColor.Blue = BG_RGBAValues(2)
+                XTRCommandsList(i).Settings.BG_RGBAColor.Alpha = BG_RGBAValues(3)
             End If
-            Dim Value18() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Font_RGBA"), ",")
-            If Value18.Length > 1 Then
-                XTRCommandsList(i).Settings.Font_RGBAColor.Red = Value18(0)
-                XTRCommandsList(i).Settings.Font_RGBAColor.Green = Value18(1)
-                XTRCommandsList(i).Settings.Font_RGBAColor.Blue = Value18(2)
-                XTRCommandsList(i).Settings.Font_RGBAColor.Alpha = Value18(3)
+            Dim Font_RGBAValues() As String = Split(CIniClass.ReadString(XTRCommandsList(i).Section, "Font_RGBA"), ",")
+            If Font_RGBAValues.Length > 1 Then
+                XTRCommandsList(i).Settings.Font_RGBAColor.Red = Font_RGBAValues(0)
+                XTRCommandsList(i).Settings.Font_RGBAColor.Green = Font_RGBAValues(1)
+                XTRCommandsList(i).Settings.Font_RGBAColor.Blue = Font_RGBAValues(2)
+                XTRCommandsList(i).Settings.Font_RGBAColor.Alpha = Font_RGBAValues(3)
             End If
             ' Key names differ from the field names here: SendAllServers is AllServersD and
             ' ShowServerName is ServerID. These are read for every section, but SaveFile writes
