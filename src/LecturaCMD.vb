@@ -704,13 +704,13 @@ Module LecturaCMD
                 Frm_CmdManager.Ruud3.Text = XTRCommandsList(i).Settings.Ruud.VIP3
                 Frm_CmdManager.Value3.Text = XTRCommandsList(i).Settings.ValueLimit.VIP3
                 'pklevel
-                Frm_CmdManager.PKLevel0.SelectedIndex = GetValue(XTRCommandsList(i).Settings.AllowPK.Free)
-                ' GetValue adds 1, so AllowPK -1 selects the first combo entry and 0 the second.
-                ' Each PKLevel combo must hold at least AllowPK + 2 items, or setting
+                Frm_CmdManager.PKLevel0.SelectedIndex = AllowPKToIndex(XTRCommandsList(i).Settings.AllowPK.Free)
+                ' AllowPKToIndex adds 1, so AllowPK -1 selects the first combo entry and 0 the
+                ' second. Each PKLevel combo must hold at least AllowPK + 2 items, or setting
                 ' SelectedIndex throws.
-                Frm_CmdManager.PKLevel1.SelectedIndex = GetValue(XTRCommandsList(i).Settings.AllowPK.VIP1)
-                Frm_CmdManager.PKLevel2.SelectedIndex = GetValue(XTRCommandsList(i).Settings.AllowPK.VIP2)
-                Frm_CmdManager.PKLevel3.SelectedIndex = GetValue(XTRCommandsList(i).Settings.AllowPK.VIP3)
+                Frm_CmdManager.PKLevel1.SelectedIndex = AllowPKToIndex(XTRCommandsList(i).Settings.AllowPK.VIP1)
+                Frm_CmdManager.PKLevel2.SelectedIndex = AllowPKToIndex(XTRCommandsList(i).Settings.AllowPK.VIP2)
+                Frm_CmdManager.PKLevel3.SelectedIndex = AllowPKToIndex(XTRCommandsList(i).Settings.AllowPK.VIP3)
 
                 'Class
                 If XTRCommandsList(i).Settings.AllowClass.DW = -1 And XTRCommandsList(i).Settings.AllowClass.DK = -1 And XTRCommandsList(i).Settings.AllowClass.FE = -1 And XTRCommandsList(i).Settings.AllowClass.MG = -1 And XTRCommandsList(i).Settings.AllowClass.DL = -1 And XTRCommandsList(i).Settings.AllowClass.SU = -1 And XTRCommandsList(i).Settings.AllowClass.RF = -1 Then
@@ -834,16 +834,15 @@ Module LecturaCMD
         Next
     End Sub
 
-    Private Function GetValue(ByVal Style As String) As Integer
-        ' AllowPK -1 becomes combo index 0 and 0 becomes 1. The Integer arrives converted to a
-        ' String and is parsed back, so it must be a whole number.
-        Return Integer.Parse(Style) + 1
+    Private Function AllowPKToIndex(ByVal AllowPK As Integer) As Integer
+        ' AllowPK -1 becomes combo index 0 and 0 becomes 1.
+        Return AllowPK + 1
     End Function
 
-    Private Function SetValue(ByVal ID As Integer) As Integer
-        ' This is the inverse of GetValue: index 0 saves -1. With nothing selected, SelectedIndex
-        ' is -1 and the stored value becomes -2.
-        Return ID - 1
+    Private Function IndexToAllowPK(ByVal Index As Integer) As Integer
+        ' This is the inverse of AllowPKToIndex: index 0 saves -1. With nothing selected,
+        ' SelectedIndex is -1 and the stored value becomes -2.
+        Return Index - 1
     End Function
 
 
@@ -1132,10 +1131,10 @@ Module LecturaCMD
         XTRCommandsList(i).Settings.Ruud.VIP3 = Frm_CmdManager.Ruud3.Text
         XTRCommandsList(i).Settings.ValueLimit.VIP3 = Frm_CmdManager.Value3.Text
         'PKLevel
-        XTRCommandsList(i).Settings.AllowPK.Free = SetValue(Frm_CmdManager.PKLevel0.SelectedIndex)
-        XTRCommandsList(i).Settings.AllowPK.VIP1 = SetValue(Frm_CmdManager.PKLevel1.SelectedIndex)
-        XTRCommandsList(i).Settings.AllowPK.VIP2 = SetValue(Frm_CmdManager.PKLevel2.SelectedIndex)
-        XTRCommandsList(i).Settings.AllowPK.VIP3 = SetValue(Frm_CmdManager.PKLevel3.SelectedIndex)
+        XTRCommandsList(i).Settings.AllowPK.Free = IndexToAllowPK(Frm_CmdManager.PKLevel0.SelectedIndex)
+        XTRCommandsList(i).Settings.AllowPK.VIP1 = IndexToAllowPK(Frm_CmdManager.PKLevel1.SelectedIndex)
+        XTRCommandsList(i).Settings.AllowPK.VIP2 = IndexToAllowPK(Frm_CmdManager.PKLevel2.SelectedIndex)
+        XTRCommandsList(i).Settings.AllowPK.VIP3 = IndexToAllowPK(Frm_CmdManager.PKLevel3.SelectedIndex)
 
         'Class
         If Frm_CmdManager.NoCheckClass.Checked = True Then
