@@ -13,8 +13,8 @@ Module LecturaCMD
 
     ''' <summary>
     ''' All settings of one command as kept in memory. Some file keys differ from the field names:
-    ''' OnlyGameMaster, OnlyUseSafeZone, Delay, SendAllServers, ShowServerName, MonsterID,
-    ''' MonsterCount, MaxPerAccount and NeedTicket.
+    ''' OnlyGameMaster, OnlyUseSafeZone, Delay, MonsterID, MonsterCount, MaxPerAccount and
+    ''' NeedTicket.
     ''' </summary>
     Public Structure XTRSettings
         Dim GameMaster As Integer
@@ -39,8 +39,8 @@ Module LecturaCMD
         Dim ValueLimit As AccountLevel 'To EVO
         Dim BG_RGBAColor As CustomRGB
         Dim Font_RGBAColor As CustomRGB
-        Dim AllServersD As Boolean
-        Dim ServerID As Boolean
+        Dim SendAllServers As Boolean
+        Dim ShowServerName As Boolean
         Dim HelperMonsterID As Integer
         Dim HelperMonsterCount As Integer
         Dim RenameUseTicket As Boolean
@@ -222,8 +222,8 @@ Module LecturaCMD
             XTRCommandsList(i).Settings.Font_RGBAColor.Green = 255
             XTRCommandsList(i).Settings.Font_RGBAColor.Blue = 255
             XTRCommandsList(i).Settings.Font_RGBAColor.Alpha = 255
-            XTRCommandsList(i).Settings.AllServersD = False
-            XTRCommandsList(i).Settings.ServerID = False
+            XTRCommandsList(i).Settings.SendAllServers = False
+            XTRCommandsList(i).Settings.ShowServerName = False
 
             ' This is stored on every entry but shown on the form and written to the file only for
             ' CMD_HELPER. ForceFillCommand uses 151 and 3 for that command instead.
@@ -600,11 +600,9 @@ Module LecturaCMD
                 XTRCommandsList(i).Settings.Font_RGBAColor.Blue = Font_RGBAValues(2)
                 XTRCommandsList(i).Settings.Font_RGBAColor.Alpha = Font_RGBAValues(3)
             End If
-            ' Key names differ from the field names here: SendAllServers is AllServersD and
-            ' ShowServerName is ServerID. These are read for every section, but SaveFile writes
-            ' them only for CMD_POST.
-            XTRCommandsList(i).Settings.AllServersD = CIniClass.ReadInteger(XTRCommandsList(i).Section, "SendAllServers")
-            XTRCommandsList(i).Settings.ServerID = CIniClass.ReadInteger(XTRCommandsList(i).Section, "ShowServerName")
+            ' These are read for every section, but SaveFile writes them only for CMD_POST.
+            XTRCommandsList(i).Settings.SendAllServers = CIniClass.ReadInteger(XTRCommandsList(i).Section, "SendAllServers")
+            XTRCommandsList(i).Settings.ShowServerName = CIniClass.ReadInteger(XTRCommandsList(i).Section, "ShowServerName")
             ' These keys are read for every section. SaveFile writes MonsterID and MonsterCount
             ' only for CMD_HELPER, MaxPerAccount only for CMD_GIFT, ResetAutoEnable only for
             ' CMD_RESET and NeedTicket only for CMD_RENAME.
@@ -810,8 +808,8 @@ Module LecturaCMD
                     Frm_CmdManager.Text_G.Value = XTRCommandsList(i).Settings.Font_RGBAColor.Green
                     Frm_CmdManager.Text_B.Value = XTRCommandsList(i).Settings.Font_RGBAColor.Blue
                     Frm_CmdManager.Text_A.Value = XTRCommandsList(i).Settings.Font_RGBAColor.Alpha
-                    Frm_CmdManager.AllowMultiServer.Checked = XTRCommandsList(i).Settings.AllServersD
-                    Frm_CmdManager.ShowServerName.Checked = XTRCommandsList(i).Settings.ServerID
+                    Frm_CmdManager.AllowMultiServer.Checked = XTRCommandsList(i).Settings.SendAllServers
+                    Frm_CmdManager.ShowServerName.Checked = XTRCommandsList(i).Settings.ShowServerName
                     ' Color.FromArgb takes alpha first, then red, green and blue. The preview is
                     ' built from the controls just set.
                     Frm_CmdManager.PostPreview.BackColor = Color.FromArgb(Convert.ToInt32(Frm_CmdManager.BG_A.Value), Convert.ToInt32(Frm_CmdManager.BG_R.Value), Convert.ToInt32(Frm_CmdManager.BG_G.Value), Convert.ToInt32(Frm_CmdManager.BG_B.Value))
@@ -1016,8 +1014,8 @@ Module LecturaCMD
                         If CheckValue(Valor) Then
                             myTextStream.WriteLine("Font_RGBA = " & Valor)
                         End If
-                        myTextStream.WriteLine("SendAllServers = " & Convert.ToInt32(XTRCommandsList(i).Settings.AllServersD))
-                        myTextStream.WriteLine("ShowServerName = " & Convert.ToInt32(XTRCommandsList(i).Settings.ServerID))
+                        myTextStream.WriteLine("SendAllServers = " & Convert.ToInt32(XTRCommandsList(i).Settings.SendAllServers))
+                        myTextStream.WriteLine("ShowServerName = " & Convert.ToInt32(XTRCommandsList(i).Settings.ShowServerName))
                     End If
 
                     If i = eCmdNumber.CMD_HELPER Then
@@ -1182,8 +1180,8 @@ Module LecturaCMD
 
         ' Like the colours, these flags are stored for every command, but SaveFile writes them
         ' only for CMD_POST.
-        XTRCommandsList(i).Settings.AllServersD = Frm_CmdManager.AllowMultiServer.Checked
-        XTRCommandsList(i).Settings.ServerID = Frm_CmdManager.ShowServerName.Checked
+        XTRCommandsList(i).Settings.SendAllServers = Frm_CmdManager.AllowMultiServer.Checked
+        XTRCommandsList(i).Settings.ShowServerName = Frm_CmdManager.ShowServerName.Checked
     End Sub
 
     ''' <summary>
@@ -1325,8 +1323,8 @@ Module LecturaCMD
                     XTRCommandsList(i).Settings.Font_RGBAColor.Green = 255
                     XTRCommandsList(i).Settings.Font_RGBAColor.Blue = 255
                     XTRCommandsList(i).Settings.Font_RGBAColor.Alpha = 255
-                    XTRCommandsList(i).Settings.AllServersD = True
-                    XTRCommandsList(i).Settings.ServerID = True
+                    XTRCommandsList(i).Settings.SendAllServers = True
+                    XTRCommandsList(i).Settings.ShowServerName = True
                 End If
                 ' These repeat the InitCommands numbers because the SetValueFull call above has
                 ' just set ValueLimit back to -1 on all four tiers.
