@@ -36,25 +36,22 @@ Public Module CIniClass
 
     Public Function ReadString(ByVal Seccion As String, Llave As String) As String
         Dim Rs As Long
-        Dim Result As String = Nothing
+        Dim Result As String = Space(256)
         ' Values longer than 255 characters come back cut short; Rs counts only the copied
         ' characters, so Left drops the padding.
-        Result = Space(256)
         Rs = GetPrivateProfileStringKey(Seccion,
         Llave, "", Result, Len(Result), Path)
         ReadString = Left(Result, Rs)
     End Function
 
     Public Sub WriteINI(ByVal Seccion As String, Llave As String, Valor As String)
-        Dim lg As Long
-
         ' Placeholder lists of -1 mean "no value", so the key is not written at all and any value
         ' already in the file stays.
         If Valor <> "-1,-1,-1,-1" AndAlso Valor <> "-1,-1,-1,-1,-1,-1,-1" Then
             Valor = " " & Valor
             ' The tab plus the leading space on the value give lines like "Key<tab>= Value".
-            Llave = Llave & Chr(9)
-            lg = WritePrivateProfileString(Seccion, Llave, Valor, Path)
+            Llave = Llave & vbTab
+            WritePrivateProfileString(Seccion, Llave, Valor, Path)
         End If
     End Sub
 

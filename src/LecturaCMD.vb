@@ -95,7 +95,7 @@ Module LecturaCMD
     ''' declaration order, so the bound is already 110 here. An entry's position equals its
     ''' eCmdNumber value, and every routine addresses commands that way.
     ''' </summary>
-    Public XTRCommandsList(CommandManager.LecturaCMD.MaxCommands) As StoreInfo
+    Public XTRCommandsList(MaxCommands) As StoreInfo
     ''' <summary>
     ''' Stays -1 until the first command is chosen. ReadCommandSetting saves the form into this
     ''' entry before loading another.
@@ -796,7 +796,7 @@ Module LecturaCMD
                 If i = eCmdNumber.CMD_POST Then
                     ' The page is added only when it is not already shown, and it is removed for
                     ' every other command.
-                    If Not (Frm_CmdManager.Tabs.TabPages.Contains((Frm_CmdManager.TabPost))) Then
+                    If Not (Frm_CmdManager.Tabs.TabPages.Contains(Frm_CmdManager.TabPost)) Then
                         Frm_CmdManager.Tabs.TabPages.Add(Frm_CmdManager.TabPost)
                     End If
                     'Fuente y Color
@@ -822,7 +822,7 @@ Module LecturaCMD
 
                 ' The advanced tab is shown only for these five commands.
                 If i = eCmdNumber.CMD_HELPER Or i = eCmdNumber.CMD_GIFT Or i = eCmdNumber.CMD_SET_PARTY Or i = eCmdNumber.CMD_RESET Or i = eCmdNumber.CMD_RENAME Then
-                    If Not (Frm_CmdManager.Tabs.TabPages.Contains((Frm_CmdManager.TabAvanzado))) Then
+                    If Not (Frm_CmdManager.Tabs.TabPages.Contains(Frm_CmdManager.TabAvanzado)) Then
                         Frm_CmdManager.Tabs.TabPages.Add(Frm_CmdManager.TabAvanzado)
                     End If
                 Else
@@ -910,8 +910,7 @@ Module LecturaCMD
                 ' Comparing a String with Nothing also matches an empty string. This skips entries
                 ' without a section name, such as CMD_START_END, so no empty [] header is written.
                 If Not XTRCommandsList(i).Section = Nothing Then
-                    Dim Section As String = "[" & XTRCommandsList(i).Section & "]"
-                    myTextStream.WriteLine(Section)
+                    myTextStream.WriteLine("[" & XTRCommandsList(i).Section & "]")
                     ' These notes are written in addition to the command's own Comments block, and
                     ' above it.
                     If i = eCmdNumber.CMD_EVENT_START Or i = eCmdNumber.CMD_EVENT_STARTJOIN Then
@@ -1019,8 +1018,8 @@ Module LecturaCMD
                     End If
 
                     If i = eCmdNumber.CMD_HELPER Then
-                        myTextStream.WriteLine("MonsterID = " & Convert.ToInt32(XTRCommandsList(i).Settings.HelperMonsterID))
-                        myTextStream.WriteLine("MonsterCount = " & Convert.ToInt32(XTRCommandsList(i).Settings.HelperMonsterCount))
+                        myTextStream.WriteLine("MonsterID = " & XTRCommandsList(i).Settings.HelperMonsterID)
+                        myTextStream.WriteLine("MonsterCount = " & XTRCommandsList(i).Settings.HelperMonsterCount)
                     End If
                     ' Each of the following keys is written only in its own command's section, as
                     ' 1 or 0.
@@ -1031,7 +1030,7 @@ Module LecturaCMD
                         myTextStream.WriteLine("ResetAutoEnable = " & Convert.ToInt32(XTRCommandsList(i).Settings.ResetAutoEnable))
                     End If
                     If i = eCmdNumber.CMD_GIFT Then
-                        myTextStream.WriteLine("MaxPerAccount = " & Convert.ToInt32(XTRCommandsList(i).Settings.GiftCountPerAcc))
+                        myTextStream.WriteLine("MaxPerAccount = " & XTRCommandsList(i).Settings.GiftCountPerAcc)
                     End If
                     myTextStream.WriteLine("")
                 End If
@@ -1160,10 +1159,8 @@ Module LecturaCMD
         XTRCommandsList(i).Settings.HelperMonsterID = Frm_CmdManager.HelperMonsterID.Text
         XTRCommandsList(i).Settings.HelperMonsterCount = Frm_CmdManager.HelperMonsterCount.Text
         XTRCommandsList(i).Settings.GiftCountPerAcc = Frm_CmdManager.GiftCountPerAcc.Text
-        ' RenameUseTicket and ResetAutoEnable are Boolean, so the 1 or 0 from Convert.ToInt32
-        ' turns back into True or False here.
-        XTRCommandsList(i).Settings.RenameUseTicket = Convert.ToInt32(Frm_CmdManager.RenameUseTicket.Checked)
-        XTRCommandsList(i).Settings.ResetAutoEnable = Convert.ToInt32(Frm_CmdManager.ResetAutoEnable.Checked)
+        XTRCommandsList(i).Settings.RenameUseTicket = Frm_CmdManager.RenameUseTicket.Checked
+        XTRCommandsList(i).Settings.ResetAutoEnable = Frm_CmdManager.ResetAutoEnable.Checked
 
         'Save Colores Post
         XTRCommandsList(i).Settings.BG_RGBAColor.Red = Convert.ToByte(Frm_CmdManager.BG_R.Value)
