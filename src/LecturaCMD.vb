@@ -1372,10 +1372,9 @@ Module LecturaCMD
 
     ''' <summary>
     ''' CommandType 0 turns every tier on and sets every per-tier limit to Valor. CommandType 1 sets
-    ''' every class to Valor, except for CMD_ADD_POINT5. Any other type changes nothing. Valor is a
-    ''' String converted to Integer on each assignment, so it must be numeric.
+    ''' every class to Valor, except for CMD_ADD_POINT5. Any other type changes nothing.
     ''' </summary>
-    Private Function SetValueFull(ByVal CommandIndex As Integer, ByVal CommandType As Integer, ByVal Valor As String)
+    Private Function SetValueFull(ByVal CommandIndex As Integer, ByVal CommandType As Integer, ByVal Valor As Integer)
         Select Case CommandType
             Case 0 '(Status Command)
                 XTRCommandsList(CommandIndex).Settings.Enable.Free = 1
